@@ -26,12 +26,12 @@ Public Class Site
         Dim deadline = Now.AddMinutes(3)
         Do
             Threading.Thread.Sleep(1000)
+            If server.HasExited OrElse Now > deadline Then Throw New TimeoutException("The site did not start.")
             Try
                 Using client As New HttpClient()
                     If client.GetAsync(Address & "/Login.aspx").Result.IsSuccessStatusCode Then Exit Do
                 End Using
             Catch ex As AggregateException
-                If Now > deadline Then Throw
             End Try
         Loop
     End Sub
