@@ -154,7 +154,7 @@ Public Class PharmacyStore_MedicineRequestApproval
             ' no update call is made.
             If ApproveFlag = 0 Then
                 _genFn.RunScript(Me, "ShowError('Warning','Select any item status ');", False)
-                chk_Approved.Focus()
+                If rptMedApprovWiseSearch.Items.Count > 0 Then chk_Approved.Focus()
                 Return
             End If
             ''*****************************END SINGLE SELECTION NO TO SELECT MULTIPLE ROW

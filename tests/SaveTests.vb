@@ -52,6 +52,13 @@ Public Class SaveTests
 
         Assert.Contains("ShowError('Warning','Select any item status ')", result)
         Assert.Equal("P/-/I-Dolo", Status(ids(0)))
+
+        ' With no pending request listed there is no box to focus: the same warning, and no error.
+        site.AddRequests()
+        Dim log = site.LogText()
+        result = Site.PostBack(client, Site.GetPage(client), "btnSave")
+        Assert.Contains("ShowError('Warning','Select any item status ')", result)
+        Assert.Equal(log, site.LogText())
     End Sub
 
     <Fact>
