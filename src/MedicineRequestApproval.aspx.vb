@@ -57,13 +57,13 @@ Public Class PharmacyStore_MedicineRequestApproval
 
     Public Sub FillRepeater()
         Try
-            Dim Usersdb As New DataTable
+            Dim Requestdb As New DataTable
             Dim nCount As Integer
             ' Print stays disabled unless at least one request row is bound.
             btnPrint.Disabled = True
-            Usersdb = New PharmacyStoreBLL().MedicineListforApproval("", "", 0)
-            If Usersdb.Rows.Count > 0 Then
-                rptMedApprovWiseSearch.DataSource = Usersdb
+            Requestdb = New PharmacyStoreBLL().MedicineListforApproval("", "", 0)
+            If Requestdb.Rows.Count > 0 Then
+                rptMedApprovWiseSearch.DataSource = Requestdb
                 rptMedApprovWiseSearch.DataBind()
                 btnPrint.Disabled = False
 
@@ -72,7 +72,7 @@ Public Class PharmacyStore_MedicineRequestApproval
                     chk_Pending.Checked = False
                     ' A null Pending is read as unchecked. Item nCount lines up with row nCount
                     ' only because the repeater was just bound to this same table.
-                    bPenFlag = IIf(IsDBNull(Usersdb.Rows(nCount).Item("Pending")), "false", Usersdb.Rows(nCount).Item("Pending"))
+                    bPenFlag = IIf(IsDBNull(Requestdb.Rows(nCount).Item("Pending")), "false", Requestdb.Rows(nCount).Item("Pending"))
                     chk_Pending.Checked = bPenFlag
                 Next
             Else
@@ -105,7 +105,7 @@ Public Class PharmacyStore_MedicineRequestApproval
 
             Dim objListMNApprove As New List(Of MedApprove)
             Dim strCancel, strStatus As String
-            Dim ikk As Integer
+            Dim RowCheckCount As Integer
             Dim retstatus As Boolean = False
             Dim _genFn As New GenFunction
 
@@ -116,23 +116,23 @@ Public Class PharmacyStore_MedicineRequestApproval
                 chk_Approved = rptMedApprovWiseSearch.Items(iC).FindControl("chkAppprove")
                 chk_Pending = rptMedApprovWiseSearch.Items(iC).FindControl("chkPending")
                 chk_Rejected = rptMedApprovWiseSearch.Items(iC).FindControl("chekRejected")
-                ikk = 0
+                RowCheckCount = 0
                 If chk_Approved.Checked = True Then
                     StatusFlag = StatusFlag + 1
-                    ikk = ikk + 1
+                    RowCheckCount = RowCheckCount + 1
                     strStatus = "Y"
                     strCancel = "N"
                     ApproveFlag = ApproveFlag + 1
 
                 End If
                 If chk_Pending.Checked = True Then
-                    ikk = ikk + 1
+                    RowCheckCount = RowCheckCount + 1
                     strStatus = "P"
                     strCancel = "N"
                     ApproveFlag = ApproveFlag + 1
                 End If
                 If chk_Rejected.Checked = True Then
-                    ikk = ikk + 1
+                    RowCheckCount = RowCheckCount + 1
                     strStatus = "N"
                     strCancel = "Y"
                     ApproveFlag = ApproveFlag + 1
@@ -141,7 +141,7 @@ Public Class PharmacyStore_MedicineRequestApproval
 
                 ' A row with two or three boxes ticked stops the whole save. Only that row's boxes
                 ' are cleared, and rows after it are not checked.
-                If ikk > 1 Then
+                If RowCheckCount > 1 Then
                     _genFn.RunScript(Me, "ShowError('Warning','Multiple selection for status is not allowed ');", False)
                     chk_Approved.Focus()
                     chk_Approved.Checked = False
@@ -224,13 +224,13 @@ Public Class PharmacyStore_MedicineRequestApproval
     End Sub
 
     Public Sub GetMedicineRequisitionApproval()
-        Dim Usersdb As New DataTable
+        Dim Requestdb As New DataTable
         Try
             ' The "Approve" filter returns the approved list, while FillRepeater passes an empty
             ' filter for pending requests.
-            Usersdb = New PharmacyStoreBLL().MedicineListforApproval("Approve", "", 0)
-            If Usersdb.Rows.Count > 0 Then
-                RptrStoreApproveList.DataSource = Usersdb
+            Requestdb = New PharmacyStoreBLL().MedicineListforApproval("Approve", "", 0)
+            If Requestdb.Rows.Count > 0 Then
+                RptrStoreApproveList.DataSource = Requestdb
                 RptrStoreApproveList.DataBind()
 
             Else
